@@ -23,4 +23,16 @@ Module Draw
         Rectangle.Y), New Point(Rectangle.X, Curve + Rectangle.Y))
         Return GraphPath
     End Function
+
+    ''' <summary>The Dark colour scheme of the themed controls.</summary>
+    Public Sub ApplyDarkScheme(ByVal Target As Control)
+        Target.BackColor = Color.FromArgb(50, 50, 50)
+        Target.ForeColor = Color.White
+    End Sub
+
+    ''' <summary>Draws the control's Text in its ForeColor, centred in Area.</summary>
+    Public Sub CenteredText(ByVal G As Graphics, ByVal Owner As Control, ByVal Area As Rectangle)
+        TextRenderer.DrawText(G, Owner.Text, Owner.Font, Area, Owner.ForeColor, _
+        TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+    End Sub
 End Module
