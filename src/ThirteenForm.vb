@@ -12,7 +12,7 @@ Public Class ThirteenForm
     Public Const TitleHeight As Integer = 30
 
     Private Scheme As ColorSchemes
-    Private DragStart As Point
+    Private DragOffset As Size
     Private Dragging As Boolean
 
     Public Property AccentColor As Color = Color.DodgerBlue
@@ -39,15 +39,14 @@ Public Class ThirteenForm
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         MyBase.OnMouseDown(e)
         Dragging = e.Button = MouseButtons.Left AndAlso e.Y < TitleHeight
-        DragStart = e.Location
+        ' The pointer's place on the window; screen positions keep the window under the pointer.
+        Dim Window As Form = FindForm()
+        DragOffset = New Size(MousePosition.X - Window.Left, MousePosition.Y - Window.Top)
     End Sub
 
     Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
         MyBase.OnMouseMove(e)
-        If Dragging Then
-            Dim Window As Form = FindForm()
-            Window.Location += New Size(e.X - DragStart.X, e.Y - DragStart.Y)
-        End If
+        If Dragging Then FindForm().Location = MousePosition - DragOffset
     End Sub
 
     Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
