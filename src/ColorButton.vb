@@ -7,7 +7,7 @@ Imports System.Drawing.Drawing2D
 Public MustInherit Class ColorButton
     Inherits Button
 
-    Public Const Curve As Integer = 4
+    Private Const Curve As Integer = 4
 
     Private ReadOnly Face As Color
 

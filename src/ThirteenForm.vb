@@ -9,7 +9,7 @@ Public Class ThirteenForm
         Dark
     End Enum
 
-    Public Const TitleHeight As Integer = 30
+    Private Const TitleHeight As Integer = 30
 
     Private Scheme As ColorSchemes
     Private DragOffset As Size
