@@ -2,11 +2,11 @@ Public Class appfive
 
 
     Private Sub ButtonBlue1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBlue1.Click
-        Dim dialogr As DialogResult = MessageBox.Show("Are you sure to close app?", "Are you sure?", MessageBoxButtons.YesNo)
+        Dim result As DialogResult = MessageBox.Show("Are you sure to close app?", "Are you sure?", MessageBoxButtons.YesNo)
 
-    If dialogr = DialogResult.No Then
+    If result = DialogResult.No Then
             'Stay
-    ElseIf dialogr = DialogResult.Yes Then
+    ElseIf result = DialogResult.Yes Then
            Close()
             NavigationForm.Show()
             End If
@@ -28,11 +28,11 @@ Public Class appfive
             Label5.Text = 0
             Label7.Text = 0
             ButtonGreen1.Enabled = False
-            Dim dialogrr As DialogResult = MessageBox.Show("Restart?", "CPSMeter", MessageBoxButtons.YesNo)
+            Dim restartResult As DialogResult = MessageBox.Show("Restart?", "CPSMeter", MessageBoxButtons.YesNo)
 
-            If dialogrr = DialogResult.No Then
+            If restartResult = DialogResult.No Then
                 'Stay
-            ElseIf dialogrr = DialogResult.Yes Then
+            ElseIf restartResult = DialogResult.Yes Then
                 Label6.Text = 0
                 ButtonGreen1.Enabled = True
                 ' This button covers ButtonGreen1 at the same spot, so pressing it starts the next
