@@ -23,45 +23,45 @@ Partial Class NavigationForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NavigationForm))
-        Me.ThirteenForm1 = New CPSMeter.ThirteenForm()
-        Me.ButtonBlue1 = New CPSMeter.ButtonBlue()
+        Me.ContentPanel = New CPSMeter.ThirteenForm()
+        Me.CloseAppButton = New CPSMeter.ButtonBlue()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.ButtonGreen3 = New CPSMeter.ButtonGreen()
-        Me.ButtonGreen2 = New CPSMeter.ButtonGreen()
-        Me.ButtonGreen1 = New CPSMeter.ButtonGreen()
-        Me.ThirteenForm1.SuspendLayout()
+        Me.FifteenSecondsButton = New CPSMeter.ButtonGreen()
+        Me.TenSecondsButton = New CPSMeter.ButtonGreen()
+        Me.FiveSecondsButton = New CPSMeter.ButtonGreen()
+        Me.ContentPanel.SuspendLayout()
         Me.SuspendLayout()
         '
-        'ThirteenForm1
+        'ContentPanel
         '
-        Me.ThirteenForm1.AccentColor = System.Drawing.Color.DodgerBlue
-        Me.ThirteenForm1.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
-        Me.ThirteenForm1.ColorScheme = CPSMeter.ThirteenForm.ColorSchemes.Dark
-        Me.ThirteenForm1.Controls.Add(Me.ButtonBlue1)
-        Me.ThirteenForm1.Controls.Add(Me.Label1)
-        Me.ThirteenForm1.Controls.Add(Me.ButtonGreen3)
-        Me.ThirteenForm1.Controls.Add(Me.ButtonGreen2)
-        Me.ThirteenForm1.Controls.Add(Me.ButtonGreen1)
-        Me.ThirteenForm1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ThirteenForm1.Font = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
-        Me.ThirteenForm1.ForeColor = System.Drawing.Color.White
-        Me.ThirteenForm1.Location = New System.Drawing.Point(0, 0)
-        Me.ThirteenForm1.Name = "ThirteenForm1"
-        Me.ThirteenForm1.Size = New System.Drawing.Size(397, 235)
-        Me.ThirteenForm1.TabIndex = 1
-        Me.ThirteenForm1.Text = "CPSMeter || 1.0"
+        Me.ContentPanel.AccentColor = System.Drawing.Color.DodgerBlue
+        Me.ContentPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
+        Me.ContentPanel.ColorScheme = CPSMeter.ThirteenForm.ColorSchemes.Dark
+        Me.ContentPanel.Controls.Add(Me.CloseAppButton)
+        Me.ContentPanel.Controls.Add(Me.Label1)
+        Me.ContentPanel.Controls.Add(Me.FifteenSecondsButton)
+        Me.ContentPanel.Controls.Add(Me.TenSecondsButton)
+        Me.ContentPanel.Controls.Add(Me.FiveSecondsButton)
+        Me.ContentPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ContentPanel.Font = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
+        Me.ContentPanel.ForeColor = System.Drawing.Color.White
+        Me.ContentPanel.Location = New System.Drawing.Point(0, 0)
+        Me.ContentPanel.Name = "ContentPanel"
+        Me.ContentPanel.Size = New System.Drawing.Size(397, 235)
+        Me.ContentPanel.TabIndex = 1
+        Me.ContentPanel.Text = "CPSMeter || 1.0"
         '
-        'ButtonBlue1
+        'CloseAppButton
         '
-        Me.ButtonBlue1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonBlue1.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ButtonBlue1.Image = Nothing
-        Me.ButtonBlue1.Location = New System.Drawing.Point(12, 200)
-        Me.ButtonBlue1.Name = "ButtonBlue1"
-        Me.ButtonBlue1.NoRounding = False
-        Me.ButtonBlue1.Size = New System.Drawing.Size(95, 23)
-        Me.ButtonBlue1.TabIndex = 6
-        Me.ButtonBlue1.Text = "Close App"
+        Me.CloseAppButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CloseAppButton.Font = New System.Drawing.Font("Arial", 10.0!)
+        Me.CloseAppButton.Image = Nothing
+        Me.CloseAppButton.Location = New System.Drawing.Point(12, 200)
+        Me.CloseAppButton.Name = "CloseAppButton"
+        Me.CloseAppButton.NoRounding = False
+        Me.CloseAppButton.Size = New System.Drawing.Size(95, 23)
+        Me.CloseAppButton.TabIndex = 6
+        Me.CloseAppButton.Text = "Close App"
         '
         'Label1
         '
@@ -73,62 +73,62 @@ Partial Class NavigationForm
         Me.Label1.TabIndex = 5
         Me.Label1.Text = "developer.example"
         '
-        'ButtonGreen3
+        'FifteenSecondsButton
         '
-        Me.ButtonGreen3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonGreen3.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ButtonGreen3.Image = Nothing
-        Me.ButtonGreen3.Location = New System.Drawing.Point(300, 103)
-        Me.ButtonGreen3.Name = "ButtonGreen3"
-        Me.ButtonGreen3.NoRounding = False
-        Me.ButtonGreen3.Size = New System.Drawing.Size(83, 31)
-        Me.ButtonGreen3.TabIndex = 4
-        Me.ButtonGreen3.Text = "15 sec"
+        Me.FifteenSecondsButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FifteenSecondsButton.Font = New System.Drawing.Font("Arial", 10.0!)
+        Me.FifteenSecondsButton.Image = Nothing
+        Me.FifteenSecondsButton.Location = New System.Drawing.Point(300, 103)
+        Me.FifteenSecondsButton.Name = "FifteenSecondsButton"
+        Me.FifteenSecondsButton.NoRounding = False
+        Me.FifteenSecondsButton.Size = New System.Drawing.Size(83, 31)
+        Me.FifteenSecondsButton.TabIndex = 4
+        Me.FifteenSecondsButton.Text = "15 sec"
         '
-        'ButtonGreen2
+        'TenSecondsButton
         '
-        Me.ButtonGreen2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonGreen2.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ButtonGreen2.Image = Nothing
-        Me.ButtonGreen2.Location = New System.Drawing.Point(144, 103)
-        Me.ButtonGreen2.Name = "ButtonGreen2"
-        Me.ButtonGreen2.NoRounding = False
-        Me.ButtonGreen2.Size = New System.Drawing.Size(70, 31)
-        Me.ButtonGreen2.TabIndex = 3
-        Me.ButtonGreen2.Text = "10 sec"
+        Me.TenSecondsButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TenSecondsButton.Font = New System.Drawing.Font("Arial", 10.0!)
+        Me.TenSecondsButton.Image = Nothing
+        Me.TenSecondsButton.Location = New System.Drawing.Point(144, 103)
+        Me.TenSecondsButton.Name = "TenSecondsButton"
+        Me.TenSecondsButton.NoRounding = False
+        Me.TenSecondsButton.Size = New System.Drawing.Size(70, 31)
+        Me.TenSecondsButton.TabIndex = 3
+        Me.TenSecondsButton.Text = "10 sec"
         '
-        'ButtonGreen1
+        'FiveSecondsButton
         '
-        Me.ButtonGreen1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonGreen1.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ButtonGreen1.Image = Nothing
-        Me.ButtonGreen1.Location = New System.Drawing.Point(12, 103)
-        Me.ButtonGreen1.Name = "ButtonGreen1"
-        Me.ButtonGreen1.NoRounding = False
-        Me.ButtonGreen1.Size = New System.Drawing.Size(70, 31)
-        Me.ButtonGreen1.TabIndex = 2
-        Me.ButtonGreen1.Text = "5 sec"
+        Me.FiveSecondsButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FiveSecondsButton.Font = New System.Drawing.Font("Arial", 10.0!)
+        Me.FiveSecondsButton.Image = Nothing
+        Me.FiveSecondsButton.Location = New System.Drawing.Point(12, 103)
+        Me.FiveSecondsButton.Name = "FiveSecondsButton"
+        Me.FiveSecondsButton.NoRounding = False
+        Me.FiveSecondsButton.Size = New System.Drawing.Size(70, 31)
+        Me.FiveSecondsButton.TabIndex = 2
+        Me.FiveSecondsButton.Text = "5 sec"
         '
         'NavigationForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(397, 235)
-        Me.Controls.Add(Me.ThirteenForm1)
+        Me.Controls.Add(Me.ContentPanel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "NavigationForm"
         Me.Text = "nav"
-        Me.ThirteenForm1.ResumeLayout(False)
-        Me.ThirteenForm1.PerformLayout()
+        Me.ContentPanel.ResumeLayout(False)
+        Me.ContentPanel.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents ButtonGreen3 As ButtonGreen
-    Friend WithEvents ThirteenForm1 As ThirteenForm
-    Friend WithEvents ButtonBlue1 As ButtonBlue
-    Friend WithEvents ButtonGreen2 As ButtonGreen
-    Friend WithEvents ButtonGreen1 As ButtonGreen
+    Friend WithEvents FifteenSecondsButton As ButtonGreen
+    Friend WithEvents ContentPanel As ThirteenForm
+    Friend WithEvents CloseAppButton As ButtonBlue
+    Friend WithEvents TenSecondsButton As ButtonGreen
+    Friend WithEvents FiveSecondsButton As ButtonGreen
 
 End Class

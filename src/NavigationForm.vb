@@ -1,6 +1,6 @@
 Public Class NavigationForm
 
-    Private Sub ButtonBlue1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonBlue1.Click
+    Private Sub CloseAppButton_Click(sender As System.Object, e As System.EventArgs) Handles CloseAppButton.Click
         ' The app closes only when the user answers Yes; answering No leaves the start screen open
         ' and unchanged.
         Dim result As DialogResult = MessageBox.Show("Are you sure to close app?", _
@@ -15,18 +15,18 @@ Public Class NavigationForm
         
     End Sub
 
-    Private Sub ButtonGreen1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonGreen1.Click
+    Private Sub FiveSecondsButton_Click(sender As System.Object, e As System.EventArgs) Handles FiveSecondsButton.Click
         ' Hiding instead of closing keeps this form's instance alive, so it can be shown again
         ' later.
         Me.Hide()
         appfive.Show()
     End Sub
 
-    Private Sub ButtonGreen2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonGreen2.Click
+    Private Sub TenSecondsButton_Click(sender As System.Object, e As System.EventArgs) Handles TenSecondsButton.Click
         MsgBox("This game mode will be added soon")
     End Sub
 
-    Private Sub ButtonGreen3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonGreen3.Click
+    Private Sub FifteenSecondsButton_Click(sender As System.Object, e As System.EventArgs) Handles FifteenSecondsButton.Click
         MsgBox("This game mode will be added soon")
     End Sub
 End Class

@@ -24,15 +24,15 @@ Partial Class appfive
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(appfive))
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.RoundTimer = New System.Windows.Forms.Timer(Me.components)
         Me.ContentPanel = New CPSMeter.ThirteenForm()
-        Me.ThirteenButton1 = New CPSMeter.ThirteenButton()
-        Me.Label7 = New System.Windows.Forms.Label()
-        Me.Label6 = New System.Windows.Forms.Label()
-        Me.Label5 = New System.Windows.Forms.Label()
+        Me.StartButton = New CPSMeter.ThirteenButton()
+        Me.TimeLabel = New System.Windows.Forms.Label()
+        Me.CpsLabel = New System.Windows.Forms.Label()
+        Me.ClicksLabel = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.ButtonBlue1 = New CPSMeter.ButtonBlue()
-        Me.ButtonGreen1 = New CPSMeter.ButtonGreen()
+        Me.ReturnButton = New CPSMeter.ButtonBlue()
+        Me.ClickButton = New CPSMeter.ButtonGreen()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -40,9 +40,9 @@ Partial Class appfive
         Me.ContentPanel.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Timer1
+        'RoundTimer
         '
-        Me.Timer1.Interval = 1000
+        Me.RoundTimer.Interval = 1000
         '
         'ContentPanel
         '
@@ -50,13 +50,13 @@ Partial Class appfive
         Me.ContentPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
         Me.ContentPanel.ColorScheme = CPSMeter.ThirteenForm.ColorSchemes.Dark
         Me.ContentPanel.Controls.Add(Me.Label8)
-        Me.ContentPanel.Controls.Add(Me.ThirteenButton1)
-        Me.ContentPanel.Controls.Add(Me.Label7)
-        Me.ContentPanel.Controls.Add(Me.Label6)
-        Me.ContentPanel.Controls.Add(Me.Label5)
+        Me.ContentPanel.Controls.Add(Me.StartButton)
+        Me.ContentPanel.Controls.Add(Me.TimeLabel)
+        Me.ContentPanel.Controls.Add(Me.CpsLabel)
+        Me.ContentPanel.Controls.Add(Me.ClicksLabel)
         Me.ContentPanel.Controls.Add(Me.Label4)
-        Me.ContentPanel.Controls.Add(Me.ButtonBlue1)
-        Me.ContentPanel.Controls.Add(Me.ButtonGreen1)
+        Me.ContentPanel.Controls.Add(Me.ReturnButton)
+        Me.ContentPanel.Controls.Add(Me.ClickButton)
         Me.ContentPanel.Controls.Add(Me.Label3)
         Me.ContentPanel.Controls.Add(Me.Label2)
         Me.ContentPanel.Controls.Add(Me.Label1)
@@ -69,49 +69,49 @@ Partial Class appfive
         Me.ContentPanel.TabIndex = 1
         Me.ContentPanel.Text = "CPSMeter | DraveRix"
         '
-        'ThirteenButton1
+        'StartButton
         '
-        Me.ThirteenButton1.AccentColor = System.Drawing.Color.DodgerBlue
-        Me.ThirteenButton1.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
-        Me.ThirteenButton1.ColorScheme = CPSMeter.ThirteenButton.ColorSchemes.Dark
-        Me.ThirteenButton1.Font = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
-        Me.ThirteenButton1.ForeColor = System.Drawing.Color.White
-        Me.ThirteenButton1.Location = New System.Drawing.Point(150, 189)
-        Me.ThirteenButton1.Name = "ThirteenButton1"
-        Me.ThirteenButton1.Size = New System.Drawing.Size(160, 58)
-        Me.ThirteenButton1.TabIndex = 22
-        Me.ThirteenButton1.Text = "Click here to start!"
-        Me.ThirteenButton1.UseVisualStyleBackColor = False
+        Me.StartButton.AccentColor = System.Drawing.Color.DodgerBlue
+        Me.StartButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
+        Me.StartButton.ColorScheme = CPSMeter.ThirteenButton.ColorSchemes.Dark
+        Me.StartButton.Font = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
+        Me.StartButton.ForeColor = System.Drawing.Color.White
+        Me.StartButton.Location = New System.Drawing.Point(150, 189)
+        Me.StartButton.Name = "StartButton"
+        Me.StartButton.Size = New System.Drawing.Size(160, 58)
+        Me.StartButton.TabIndex = 22
+        Me.StartButton.Text = "Click here to start!"
+        Me.StartButton.UseVisualStyleBackColor = False
         '
-        'Label7
+        'TimeLabel
         '
-        Me.Label7.AutoSize = True
-        Me.Label7.ForeColor = System.Drawing.Color.White
-        Me.Label7.Location = New System.Drawing.Point(429, 96)
-        Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(19, 23)
-        Me.Label7.TabIndex = 21
-        Me.Label7.Text = "0"
+        Me.TimeLabel.AutoSize = True
+        Me.TimeLabel.ForeColor = System.Drawing.Color.White
+        Me.TimeLabel.Location = New System.Drawing.Point(429, 96)
+        Me.TimeLabel.Name = "TimeLabel"
+        Me.TimeLabel.Size = New System.Drawing.Size(19, 23)
+        Me.TimeLabel.TabIndex = 21
+        Me.TimeLabel.Text = "0"
         '
-        'Label6
+        'CpsLabel
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.ForeColor = System.Drawing.Color.White
-        Me.Label6.Location = New System.Drawing.Point(73, 96)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(19, 23)
-        Me.Label6.TabIndex = 20
-        Me.Label6.Text = "0"
+        Me.CpsLabel.AutoSize = True
+        Me.CpsLabel.ForeColor = System.Drawing.Color.White
+        Me.CpsLabel.Location = New System.Drawing.Point(73, 96)
+        Me.CpsLabel.Name = "CpsLabel"
+        Me.CpsLabel.Size = New System.Drawing.Size(19, 23)
+        Me.CpsLabel.TabIndex = 20
+        Me.CpsLabel.Text = "0"
         '
-        'Label5
+        'ClicksLabel
         '
-        Me.Label5.AutoSize = True
-        Me.Label5.ForeColor = System.Drawing.Color.White
-        Me.Label5.Location = New System.Drawing.Point(243, 96)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(19, 23)
-        Me.Label5.TabIndex = 19
-        Me.Label5.Text = "0"
+        Me.ClicksLabel.AutoSize = True
+        Me.ClicksLabel.ForeColor = System.Drawing.Color.White
+        Me.ClicksLabel.Location = New System.Drawing.Point(243, 96)
+        Me.ClicksLabel.Name = "ClicksLabel"
+        Me.ClicksLabel.Size = New System.Drawing.Size(19, 23)
+        Me.ClicksLabel.TabIndex = 19
+        Me.ClicksLabel.Text = "0"
         '
         'Label4
         '
@@ -123,30 +123,30 @@ Partial Class appfive
         Me.Label4.TabIndex = 18
         Me.Label4.Text = "Clicks:"
         '
-        'ButtonBlue1
+        'ReturnButton
         '
-        Me.ButtonBlue1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonBlue1.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ButtonBlue1.Image = Nothing
-        Me.ButtonBlue1.Location = New System.Drawing.Point(23, 332)
-        Me.ButtonBlue1.Name = "ButtonBlue1"
-        Me.ButtonBlue1.NoRounding = False
-        Me.ButtonBlue1.Size = New System.Drawing.Size(90, 23)
-        Me.ButtonBlue1.TabIndex = 17
-        Me.ButtonBlue1.Text = "Return"
+        Me.ReturnButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ReturnButton.Font = New System.Drawing.Font("Arial", 10.0!)
+        Me.ReturnButton.Image = Nothing
+        Me.ReturnButton.Location = New System.Drawing.Point(23, 332)
+        Me.ReturnButton.Name = "ReturnButton"
+        Me.ReturnButton.NoRounding = False
+        Me.ReturnButton.Size = New System.Drawing.Size(90, 23)
+        Me.ReturnButton.TabIndex = 17
+        Me.ReturnButton.Text = "Return"
         '
-        'ButtonGreen1
+        'ClickButton
         '
-        Me.ButtonGreen1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonGreen1.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ButtonGreen1.Image = Nothing
-        Me.ButtonGreen1.Location = New System.Drawing.Point(150, 189)
-        Me.ButtonGreen1.Name = "ButtonGreen1"
-        Me.ButtonGreen1.NoRounding = False
-        Me.ButtonGreen1.Size = New System.Drawing.Size(160, 58)
-        Me.ButtonGreen1.TabIndex = 16
-        Me.ButtonGreen1.TabStop = False
-        Me.ButtonGreen1.Text = "CLICK HERE"
+        Me.ClickButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ClickButton.Font = New System.Drawing.Font("Arial", 10.0!)
+        Me.ClickButton.Image = Nothing
+        Me.ClickButton.Location = New System.Drawing.Point(150, 189)
+        Me.ClickButton.Name = "ClickButton"
+        Me.ClickButton.NoRounding = False
+        Me.ClickButton.Size = New System.Drawing.Size(160, 58)
+        Me.ClickButton.TabIndex = 16
+        Me.ClickButton.TabStop = False
+        Me.ClickButton.Text = "CLICK HERE"
         '
         'Label3
         '
@@ -203,14 +203,14 @@ Partial Class appfive
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents ThirteenButton1 As CPSMeter.ThirteenButton
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents RoundTimer As System.Windows.Forms.Timer
+    Friend WithEvents StartButton As CPSMeter.ThirteenButton
+    Friend WithEvents TimeLabel As System.Windows.Forms.Label
+    Friend WithEvents CpsLabel As System.Windows.Forms.Label
+    Friend WithEvents ClicksLabel As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents ButtonGreen1 As CPSMeter.ButtonGreen
-    Friend WithEvents ButtonBlue1 As CPSMeter.ButtonBlue
+    Friend WithEvents ClickButton As CPSMeter.ButtonGreen
+    Friend WithEvents ReturnButton As CPSMeter.ButtonBlue
     Friend WithEvents ContentPanel As CPSMeter.ThirteenForm
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

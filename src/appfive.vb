@@ -1,7 +1,7 @@
 Public Class appfive
 
 
-    Private Sub ButtonBlue1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBlue1.Click
+    Private Sub ReturnButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReturnButton.Click
         Dim result As DialogResult = MessageBox.Show("Are you sure to close app?", "Are you sure?", MessageBoxButtons.YesNo)
 
     If result = DialogResult.No Then
@@ -12,38 +12,38 @@ Public Class appfive
             End If
     End Sub
 
-    Private Sub ButtonGreen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGreen1.Click
-        ' Label5's text is the click count, parsed and rewritten on each click.
-        Label5.Text += 1
+    Private Sub ClickButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClickButton.Click
+        ' ClicksLabel's text is the click count, parsed and rewritten on each click.
+        ClicksLabel.Text += 1
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Label7.Text += 1
-        ' Label7 counts seconds, one per 1000 ms tick, so the session ends on the fifth tick.
-        If Label7.Text = 5 Then
-            Timer1.Stop()
+    Private Sub RoundTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RoundTimer.Tick
+        TimeLabel.Text += 1
+        ' TimeLabel counts seconds, one per 1000 ms tick, so the session ends on the fifth tick.
+        If TimeLabel.Text = 5 Then
+            RoundTimer.Stop()
             ' For example, 23 clicks gives 4.6 CPS.
-            Label6.Text = (Label5.Text / 5)
-            MsgBox("Time is over! Result " & Label6.Text & " CPS in 5 seconds")
-            Label5.Text = 0
-            Label7.Text = 0
-            ButtonGreen1.Enabled = False
+            CpsLabel.Text = (ClicksLabel.Text / 5)
+            MsgBox("Time is over! Result " & CpsLabel.Text & " CPS in 5 seconds")
+            ClicksLabel.Text = 0
+            TimeLabel.Text = 0
+            ClickButton.Enabled = False
             Dim restartResult As DialogResult = MessageBox.Show("Restart?", "CPSMeter", MessageBoxButtons.YesNo)
 
             If restartResult = DialogResult.No Then
                 'Stay
             ElseIf restartResult = DialogResult.Yes Then
-                Label6.Text = 0
-                ButtonGreen1.Enabled = True
-                ' This button covers ButtonGreen1 at the same spot, so pressing it starts the next
+                CpsLabel.Text = 0
+                ClickButton.Enabled = True
+                ' This button covers ClickButton at the same spot, so pressing it starts the next
                 ' session.
-                ThirteenButton1.Show()
+                StartButton.Show()
             End If
         End If
     End Sub
 
-    Private Sub ThirteenButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirteenButton1.Click
-        Timer1.Start()
-        ThirteenButton1.Hide()
+    Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
+        RoundTimer.Start()
+        StartButton.Hide()
     End Sub
 End Class

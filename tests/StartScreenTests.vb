@@ -31,8 +31,8 @@ Public Class StartScreenTests
         Dim Title As String = Nothing
         Dim Buttons As String() = Nothing
         RunProgram(Sub(Nav)
-                       Title = If(Nav.Visible, Nav.ThirteenForm1.Text, Nothing)
-                       Buttons = New Control() {Nav.ButtonGreen1, Nav.ButtonGreen2, Nav.ButtonGreen3, Nav.ButtonBlue1}.
+                       Title = If(Nav.Visible, Nav.ContentPanel.Text, Nothing)
+                       Buttons = New Control() {Nav.FiveSecondsButton, Nav.TenSecondsButton, Nav.FifteenSecondsButton, Nav.CloseAppButton}.
                            Where(Function(B) B.Visible).Select(Function(B) B.Text).ToArray()
                        Nav.Close()
                    End Sub)
@@ -46,9 +46,9 @@ Public Class StartScreenTests
         Dim OpenAfterNo As Boolean
         RunProgram(Sub(Nav)
                        AnswerBoxes(Seen, DialogResult.No, DialogResult.Yes)
-                       Nav.ButtonBlue1.PerformClick()
-                       OpenAfterNo = Nav.Visible AndAlso Nav.ThirteenForm1.Text = "CPSMeter || 1.0"
-                       Nav.ButtonBlue1.PerformClick()
+                       Nav.CloseAppButton.PerformClick()
+                       OpenAfterNo = Nav.Visible AndAlso Nav.ContentPanel.Text = "CPSMeter || 1.0"
+                       Nav.CloseAppButton.PerformClick()
                    End Sub)
         Assert.True(OpenAfterNo)
         Assert.Equal({"Are you sure to close app?", "Are you sure to close app?"}, Seen)
@@ -58,7 +58,7 @@ Public Class StartScreenTests
     Public Sub FiveSecOpensTheClickTest()
         Dim Nav As NavigationForm = MyProject.Forms.NavigationForm
         Nav.Show()
-        Nav.ButtonGreen1.PerformClick()
+        Nav.FiveSecondsButton.PerformClick()
         Assert.True(PumpUntil(Function() MyProject.Forms.appfive.Visible))
         Assert.False(Nav.Visible)
     End Sub
@@ -69,8 +69,8 @@ Public Class StartScreenTests
         Dim Nav As NavigationForm = MyProject.Forms.NavigationForm
         Nav.Show()
         AnswerBoxes(Seen, DialogResult.OK, DialogResult.OK)
-        Nav.ButtonGreen2.PerformClick()
-        Nav.ButtonGreen3.PerformClick()
+        Nav.TenSecondsButton.PerformClick()
+        Nav.FifteenSecondsButton.PerformClick()
         Assert.Equal({"This game mode will be added soon", "This game mode will be added soon"}, Seen)
         Assert.True(Nav.Visible)
     End Sub

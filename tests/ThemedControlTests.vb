@@ -7,14 +7,14 @@ Public Class ThemedControlTests
     Public Sub QuickClicksEachCountAndADisabledButtonCountsNone()
         Dim Five As appfive = MyProject.Forms.appfive
         Five.Show()
-        Five.ThirteenButton1.PerformClick()
-        Five.Timer1.Stop()
-        Dim Target As String = String.Format("mousemove --window {0} 20 20 click --repeat 2 --delay 80 1", Five.ButtonGreen1.Handle)
+        Five.StartButton.PerformClick()
+        Five.RoundTimer.Stop()
+        Dim Target As String = String.Format("mousemove --window {0} 20 20 click --repeat 2 --delay 80 1", Five.ClickButton.Handle)
         Xdotool(Target)
-        Assert.Equal("2", Five.Label5.Text)
-        Five.ButtonGreen1.Enabled = False
+        Assert.Equal("2", Five.ClicksLabel.Text)
+        Five.ClickButton.Enabled = False
         Xdotool(Target)
-        Assert.Equal("2", Five.Label5.Text)
+        Assert.Equal("2", Five.ClicksLabel.Text)
     End Sub
 
     <Fact>
@@ -24,7 +24,7 @@ Public Class ThemedControlTests
         PumpUntil(Function() False, 0.5)
         For Each Case_ In {New With {.Y = 10, .Moves = True}, New With {.Y = 80, .Moves = False}}
             Dim Before As Point = Nav.Location
-            Dim Grip As Point = Nav.ThirteenForm1.PointToScreen(New Point(150, Case_.Y))
+            Dim Grip As Point = Nav.ContentPanel.PointToScreen(New Point(150, Case_.Y))
             Xdotool(String.Format("mousemove {0} {1} mousedown 1 sleep 0.2 mousemove {2} {3} sleep 0.2 mousemove {4} {5} sleep 0.2 mouseup 1",
                                   Grip.X, Grip.Y, Grip.X + 20, Grip.Y + 20, Grip.X + 60, Grip.Y + 40))
             Assert.Equal(If(Case_.Moves, Before + New Size(60, 40), Before), Nav.Location)
@@ -34,7 +34,7 @@ Public Class ThemedControlTests
     <Fact>
     Public Sub RoundingDependsOnNoRounding()
         Dim Nav As NavigationForm = MyProject.Forms.NavigationForm
-        Dim Button As ButtonBlue = Nav.ButtonBlue1
+        Dim Button As ButtonBlue = Nav.CloseAppButton
         For Each Rounded In {True, False}
             Button.NoRounding = Not Rounded
             Using Face As New Bitmap(Button.Width, Button.Height)
