@@ -22,12 +22,12 @@ Public Class ThemedControlTests
         Dim Nav As NavigationForm = MyProject.Forms.NavigationForm
         Nav.Show()
         PumpUntil(Function() False, 0.5)
-        For Each Case_ In {New With {.Y = 10, .Moves = True}, New With {.Y = 80, .Moves = False}}
+        For Each Press In {New With {.Y = 10, .Moves = True}, New With {.Y = 80, .Moves = False}}
             Dim Before As Point = Nav.Location
-            Dim Grip As Point = Nav.ContentPanel.PointToScreen(New Point(150, Case_.Y))
+            Dim Grip As Point = Nav.ContentPanel.PointToScreen(New Point(150, Press.Y))
             Xdotool(String.Format("mousemove {0} {1} mousedown 1 sleep 0.2 mousemove {2} {3} sleep 0.2 mousemove {4} {5} sleep 0.2 mouseup 1",
                                   Grip.X, Grip.Y, Grip.X + 20, Grip.Y + 20, Grip.X + 60, Grip.Y + 40))
-            Assert.Equal(If(Case_.Moves, Before + New Size(60, 40), Before), Nav.Location)
+            Assert.Equal(If(Press.Moves, Before + New Size(60, 40), Before), Nav.Location)
         Next
     End Sub
 
